@@ -33,7 +33,7 @@ Public Class frmExample_1
         MKGrid1.ComboItemsList(6, CitysStr)
     End Sub
 
-    Private Sub ArabicControls()
+    Protected Sub ArabicControls()
         MKGrid1.Rows = 2
         MKGrid1.Cols = 7
         MKGrid1.AllowUserResizing = KGrid.AllowResizeConst.flexResizeBoth
