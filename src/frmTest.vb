@@ -28,37 +28,31 @@ Partial Public Class frmTest
 
                 Frm = New frmExample_1()
                 Frm.Show()
-                Frm = Nothing
 
         ElseIf Option2.Checked = True Then
 
                 Frm = New frmExample_2()
                 Frm.Show()
-                Frm = Nothing
 
         ElseIf Option3.Checked = True Then
 
                 Frm = New frmExample_3()
                 Frm.Show()
-                Frm = Nothing
 
         ElseIf Option4.Checked = True Then
 
                 Frm = New frmExample_4()
                 Frm.Show()
-                Frm = Nothing
 
         ElseIf Option5.Checked = True Then
 
                 Frm = New frmExample_5()
                 Frm.Show()
-                Frm = Nothing
 
         ElseIf Option6.Checked = True Then
 
                 Frm = New frmExample_6()
                 Frm.Show()
-                Frm = Nothing
         End If
     End Sub
 
