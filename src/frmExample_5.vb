@@ -20,13 +20,13 @@ Partial Public Class frmExample_5
     ''' Passing True disables the navigation, resize and hide buttons, and False enables them. Load
     ''' and Exit are never touched, so they stay usable.
     ''' </summary>
-    Private Sub SetButtons(ByRef bVal As Boolean)
-        Me.cmdResize.Enabled = Not (bVal)
-        Me.cmdHide.Enabled = Not (bVal)
-        Me.cmdFirst.Enabled = Not (bVal)
-        Me.cmdPrev.Enabled = Not (bVal)
-        Me.cmdNext.Enabled = Not (bVal)
-        Me.cmdLast.Enabled = Not (bVal)
+    Private Sub SetButtons(ByVal bDisable As Boolean)
+        Me.cmdResize.Enabled = Not bDisable
+        Me.cmdHide.Enabled = Not bDisable
+        Me.cmdFirst.Enabled = Not bDisable
+        Me.cmdPrev.Enabled = Not bDisable
+        Me.cmdNext.Enabled = Not bDisable
+        Me.cmdLast.Enabled = Not bDisable
     End Sub
 
     Private Sub SetControls()
